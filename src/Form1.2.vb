@@ -52,9 +52,7 @@ Partial Public Class Form1
         ' about 2.819.
         TextBox22.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22.13) ^ m_1 * (65.4 * Math.Sin(Val(TextBox21.Text)) * Math.Sin(Val(TextBox21.Text)) + 4.5 * Math.Sin(Val(TextBox21.Text)) + 0.0654), 4)
 
-        ' This compares the raw text, not Val of it, so TextBox4 must hold a number. Blank or
-        ' non-numeric text raises an exception here.
-        If TextBox4.Text < 4.5 Then
+        If Val(TextBox4.Text) < 4.5 Then
             ' Below 4.5 the exponent m_3 becomes 0, so the length term equals 1 and the
             ' short-slope result below depends on steepness alone.
             m_2 = 0.0
@@ -65,9 +63,9 @@ Partial Public Class Form1
         ' Turns the ratio into an exponent between 0 and 1; a ratio of 1 gives 0.5.
         m_3 = m_2 / (1 + m_2)
 
-        If TextBox4.Text < 4.5 Then
+        If Val(TextBox4.Text) < 4.5 Then
             TextBox23.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22.13) ^ m_3 * (3 * Math.Sin(Val(TextBox21.Text)) ^ 0.8 + 0.56), 4)
-        ElseIf TextBox21.Text < 0.09 Then
+        ElseIf Val(TextBox21.Text) < 0.09 Then
             TextBox23.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22.13) ^ m_3 * (10.8 * Math.Sin(Val(TextBox21.Text)) + 0.03), 4)
         Else
             TextBox23.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22.13) ^ m_3 * (16.8 * Math.Sin(Val(TextBox21.Text)) - 0.5), 4)
@@ -80,7 +78,8 @@ Partial Public Class Form1
         TextBox25.Text = Math.Round((m_3 + 1) * (CDbl(Val(TextBox4.Text)) / 22.13) ^ m_3 * (Math.Sin(Val(TextBox21.Text)) / 0.0896) ^ m_4, 4)
 
         Dim m_5 As Double = 0.0
-        ' Unlike m_1, this exponent is chosen from the degree value in TextBox20.
+        ' Unlike m_1, this exponent is chosen from the degree value in TextBox20; the sine below
+        ' takes the radians, as the other equations do.
         If Val(TextBox20.Text) < 0.57 Then
             m_5 = 0.2
         ElseIf Val(TextBox20.Text) < 1.72 Then
@@ -90,7 +89,7 @@ Partial Public Class Form1
         Else
             m_5 = 0.5
         End If
-        TextBox13.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22) ^ m_5 * (65.41 * Math.Sin(Val(TextBox20.Text)) * Math.Sin(Val(TextBox20.Text)) + 4.56 * Math.Sin(Val(TextBox20.Text)) + 0.065), 4)
+        TextBox13.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22) ^ m_5 * (65.41 * Math.Sin(Val(TextBox21.Text)) * Math.Sin(Val(TextBox21.Text)) + 4.56 * Math.Sin(Val(TextBox21.Text)) + 0.065), 4)
 
         ' Copies the result of whichever equation is selected into TextBox28. If none of these
         ' buttons is checked, TextBox28 keeps its old value.
@@ -127,7 +126,7 @@ Partial Public Class Form1
         End If
         TextBox22.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22.13) ^ m_1 * (65.4 * Math.Sin(Val(TextBox21.Text)) * Math.Sin(Val(TextBox21.Text)) + 4.5 * Math.Sin(Val(TextBox21.Text)) + 0.0654), 4)
 
-        If TextBox4.Text < 4.5 Then
+        If Val(TextBox4.Text) < 4.5 Then
             m_2 = 0.0
         Else
             m_2 = Math.Sin(Val(TextBox21.Text)) / 0.0896 / (Math.Sin(Val(TextBox21.Text)) ^ 0.8 + 0.56)
@@ -135,9 +134,9 @@ Partial Public Class Form1
 
         m_3 = m_2 / (1 + m_2)
 
-        If TextBox4.Text < 4.5 Then
+        If Val(TextBox4.Text) < 4.5 Then
             TextBox23.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22.13) ^ m_3 * (3 * Math.Sin(Val(TextBox21.Text)) ^ 0.8 + 0.56), 4)
-        ElseIf TextBox21.Text < 0.09 Then
+        ElseIf Val(TextBox21.Text) < 0.09 Then
             TextBox23.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22.13) ^ m_3 * (10.8 * Math.Sin(Val(TextBox21.Text)) + 0.03), 4)
         Else
             TextBox23.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22.13) ^ m_3 * (16.8 * Math.Sin(Val(TextBox21.Text)) - 0.5), 4)
@@ -157,7 +156,7 @@ Partial Public Class Form1
         Else
             m_5 = 0.5
         End If
-        TextBox13.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22) ^ m_5 * (65.41 * Math.Sin(Val(TextBox20.Text)) * Math.Sin(Val(TextBox20.Text)) + 4.56 * Math.Sin(Val(TextBox20.Text)) + 0.065), 4)
+        TextBox13.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22) ^ m_5 * (65.41 * Math.Sin(Val(TextBox21.Text)) * Math.Sin(Val(TextBox21.Text)) + 4.56 * Math.Sin(Val(TextBox21.Text)) + 0.065), 4)
 
         If RadioButton6.Checked Then
             TextBox28.Text = TextBox22.Text
@@ -384,10 +383,10 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub RadioButton4_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton4.CheckedChanged
+    Private Sub RadioButton4_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton4.CheckedChanged, ComboBox4.SelectedIndexChanged
         If RadioButton4.Checked = True Then 'User Deffine
-            ' Index 0 gives 0; otherwise the selected preset text is taken as the value. Runs only
-            ' when the button becomes checked.
+            ' Index 0 gives 0; otherwise the selected preset text is taken as the value. Runs when
+            ' the button becomes checked and when the soil changes.
             If ComboBox4.SelectedIndex <> 0 Then
                 TextBox6.Text = ComboBox4.Text
             Else

@@ -212,6 +212,62 @@ Partial Public Class Form1
 
     End Sub
     ''' <summary>
+    ''' The slope table for the P factor: the lower bound of each slope class (%), then one column
+    ''' for each ComboBox10 practice. Index 0 is the placeholder choice in each list.
+    ''' </summary>
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        DataGridView1.Rows.Add(0, 0.6, 0.3, 0.12)
+        DataGridView1.Rows.Add(3, 0.5, 0.25, 0.1)
+        DataGridView1.Rows.Add(9, 0.6, 0.3, 0.12)
+        DataGridView1.Rows.Add(13, 0.7, 0.35, 0.14)
+        DataGridView1.Rows.Add(17, 0.8, 0.4, 0.16)
+        DataGridView1.Rows.Add(21, 0.9, 0.45, 0.18)
+        ComboBox1.SelectedIndex = 0
+        ComboBox2.SelectedIndex = 0
+        ComboBox3.SelectedIndex = 0
+        ComboBox8.SelectedIndex = 0
+        ComboBox10.SelectedIndex = 0
+        ComboBox11.SelectedIndex = 0
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        OpenData(OpenFileDialog1, TextBox1, ListView1)
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        OpenData(OpenFileDialog2, TextBox2, ListView2)
+    End Sub
+
+    ''' <summary>
+    ''' Each line after the header of the chosen CSV file becomes one row of the list, one field a
+    ''' column: Year,Month,Rainfall for ListView1, and Year,Month,Rainfall,Rain days,R for ListView2.
+    ''' </summary>
+    Private Sub OpenData(Dialog As OpenFileDialog, Path As TextBox, Data As ListView)
+        If Dialog.ShowDialog() <> DialogResult.OK Then
+            Exit Sub
+        End If
+        Dim Lines() As String = IO.File.ReadAllLines(Dialog.FileName)
+        Data.Items.Clear()
+        For i = 1 To Lines.Count - 1
+            Data.Items.Add(New ListViewItem(Lines(i).Split(","c)))
+        Next
+        Path.Text = Dialog.FileName
+    End Sub
+
+    'STATION, EQUATION AND SOIL: the hidden lists hold the values in the same order
+    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
+        ComboBox5.SelectedIndex = ComboBox1.SelectedIndex
+    End Sub
+
+    Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
+        ComboBox6.SelectedIndex = ComboBox2.SelectedIndex
+    End Sub
+
+    Private Sub ComboBox3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox3.SelectedIndexChanged
+        ComboBox4.SelectedIndex = ComboBox3.SelectedIndex
+    End Sub
+
+    ''' <summary>
     ''' ComboBox9 items are records of the form "group,name,value,..." and item 0 is skipped. This
     ''' lists the names of the chosen group. It also clears ListView5 so no C row from another group
     ''' is left for Button3.
