@@ -211,6 +211,7 @@ Partial Public Class Form1
 
 
     End Sub
+
     ''' <summary>
     ''' The slope table for the P factor: the lower bound of each slope class (%), then one column
     ''' for each ComboBox10 practice. Index 0 is the placeholder choice in each list.
