@@ -8,28 +8,28 @@ Partial Public Class Form1
     Private Sub TextBox20_TextLeave(sender As Object, e As EventArgs) Handles TextBox20.Leave
         ' Percent is taken from the rounded radians, so 10 degrees gives 0.1745 rad and 17.63
         ' percent. Setting TextBox21 fires its TextChanged, which recomputes all factors.
-        TextBox21.Text = Val(Math.Round(CDbl(TextBox20.Text) * 3.141592653589793 / 180, 4))
+        TextBox21.Text = Val(Math.Round(Val(TextBox20.Text) * 3.141592653589793 / 180, 4))
         TextBox3.Text = Val(Math.Round(Math.Tan(CDbl(TextBox21.Text)) * 100, 2))
         ' Setting TextBox5 fires its TextChanged, which redoes the cover lookup for the new slope.
         TextBox5.Text = Val(TextBox3.Text)
     End Sub
 
     Private Sub TextBox21_TextLeave(sender As Object, e As EventArgs) Handles TextBox21.Leave
-        TextBox20.Text = Val(Math.Round(CDbl(TextBox21.Text) / 3.141592653589793 * 180, 2))
-        TextBox3.Text = Val(Math.Round(Math.Tan(CDbl(TextBox21.Text)) * 100, 2))
+        TextBox20.Text = Val(Math.Round(Val(TextBox21.Text) / 3.141592653589793 * 180, 2))
+        TextBox3.Text = Val(Math.Round(Math.Tan(Val(TextBox21.Text)) * 100, 2))
         TextBox5.Text = Val(TextBox3.Text)
     End Sub
 
     Private Sub TextBox3_TextChanged(sender As Object, e As EventArgs) Handles TextBox3.Leave
         TextBox5.Text = Val(TextBox3.Text)
         ' Degrees are derived from the rounded radians rather than straight from the percent.
-        TextBox21.Text = Val(Math.Round(Math.Atan(CDbl(TextBox3.Text) / 100), 4))
+        TextBox21.Text = Val(Math.Round(Math.Atan(Val(TextBox3.Text) / 100), 4))
         TextBox20.Text = Val(Math.Round(CDbl(TextBox21.Text) / 3.141592653589793 * 180, 2))
 
     End Sub
     Private Sub TextBox5_TextLeave(sender As Object, e As EventArgs) Handles TextBox5.Leave
         TextBox3.Text = TextBox5.Text
-        TextBox21.Text = Val(Math.Round(Math.Atan(CDbl(TextBox3.Text) / 100), 4))
+        TextBox21.Text = Val(Math.Round(Math.Atan(Val(TextBox3.Text) / 100), 4))
         TextBox20.Text = Val(Math.Round(CDbl(TextBox21.Text) / 3.141592653589793 * 180, 2))
 
     End Sub
@@ -188,8 +188,8 @@ Partial Public Class Form1
                 ' fails.
                 For i As Integer = 0 To DataGridView1.RowCount - 1
                     j = DataGridView1.RowCount - 1 - i
-                    ' CDbl on the slope text raises an exception when it is blank or non-numeric.
-                    If Val(DataGridView1(0, j).Value) > CDbl(TextBox5.Text) Then
+                    ' Val reads blank or non-numeric slope text as 0.
+                    If Val(DataGridView1(0, j).Value) > Val(TextBox5.Text) Then
                         Data_Row = Data_Row - 1
                     End If
                 Next
@@ -220,7 +220,7 @@ Partial Public Class Form1
 
                 For i As Integer = 0 To DataGridView1.RowCount - 1
                     j = DataGridView1.RowCount - 1 - i
-                    If Val(DataGridView1(0, j).Value) > CDbl(TextBox5.Text) Then
+                    If Val(DataGridView1(0, j).Value) > Val(TextBox5.Text) Then
                         Data_Row = Data_Row - 1
                     End If
                 Next
@@ -403,7 +403,7 @@ Partial Public Class Form1
 
                 For i As Integer = 0 To DataGridView1.RowCount - 1
                     j = DataGridView1.RowCount - 1 - i
-                    If Val(DataGridView1(0, j).Value) > CDbl(TextBox5.Text) Then
+                    If Val(DataGridView1(0, j).Value) > Val(TextBox5.Text) Then
                         Data_Row = Data_Row - 1
                     End If
                 Next
@@ -431,7 +431,7 @@ Partial Public Class Form1
 
                 For i As Integer = 0 To DataGridView1.RowCount - 1
                     j = DataGridView1.RowCount - 1 - i
-                    If Val(DataGridView1(0, j).Value) > CDbl(TextBox5.Text) Then
+                    If Val(DataGridView1(0, j).Value) > Val(TextBox5.Text) Then
                         Data_Row = Data_Row - 1
                     End If
                 Next

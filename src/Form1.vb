@@ -33,9 +33,8 @@ Partial Public Class Form1
                 test = 20
             End If
         End If
-        ' TextBox28 and TextBox29 text is converted to a number for this comparison, so both must
-        ' hold a parsable value by the time this runs.
-        If TextBox28.Text <= 0 Then
+        ' Val turns empty or non-numeric text in TextBox28 and TextBox29 into 0, which is refused.
+        If Val(TextBox28.Text) <= 0 Then
             MsgBox("Add LS factor")
             test = 20
         End If
@@ -55,7 +54,7 @@ Partial Public Class Form1
                 test = 20
             End If
         End If
-        If TextBox29.Text <= 0 Then
+        If Val(TextBox29.Text) <= 0 Then
             MsgBox("Add HRU area")
             test = 20
         End If
@@ -317,7 +316,7 @@ Partial Public Class Form1
                 y = DataGridView1.RowCount - 1
                 For i = 0 To DataGridView1.RowCount - 1
                     x = DataGridView1.RowCount - 1 - i
-                    If Val(DataGridView1.Item(0, x).Value) > TextBox5.Text Then
+                    If Val(DataGridView1.Item(0, x).Value) > Val(TextBox5.Text) Then
                         y += -1
                     End If
                 Next

@@ -122,6 +122,12 @@ Public Class Form1Tests
         Form.TextBox3.Text = "100"
         Form.TextBox4.Focus()
         Assert.Equal({"0.7854", "45"}, {Form.TextBox21.Text, Form.TextBox20.Text})
+        For Each Box In {Form.TextBox20, Form.TextBox21, Form.TextBox3, Form.TextBox5}
+            Box.Focus()
+            Box.Text = ""
+            Form.TextBox4.Focus()
+        Next
+        Assert.Equal({"0", "0"}, {Form.TextBox21.Text, Form.TextBox20.Text})
     End Sub
 
     <Fact>
@@ -163,6 +169,13 @@ Public Class Form1Tests
         Assert.Equal("0.3", Form.TextBox27.Text)
         Form.TextBox5.Text = "25"
         Assert.Equal("0.45", Form.TextBox27.Text)
+        Form.TextBox5.Text = ""
+        Assert.Equal("0.3", Form.TextBox27.Text)
+        Form.ComboBox10.SelectedIndex = 3
+        Form.ComboBox11.SelectedIndex = 1
+        Form.RadioButton10.Checked = True
+        Form.RadioButton11.Checked = True
+        Assert.Equal("0.12", Form.TextBox27.Text)
     End Sub
 
     <Fact>
@@ -204,8 +217,10 @@ Public Class Form1Tests
         Inputs()
         Form.RadioButton3.Checked = True
         Form.ComboBox1.SelectedIndex = 0
+        Form.TextBox28.Text = ""
+        Form.TextBox29.Text = ""
         Click(Form.Button3)
-        Assert.Equal({"select station"}, Messages)
+        Assert.Equal({"select station", "Add LS factor", "Add HRU area"}, Messages)
         Assert.Equal(0, Form.ListView3.Items.Count)
         Assert.Equal(0, Form.ListView4.Items.Count)
     End Sub
