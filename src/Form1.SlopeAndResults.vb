@@ -3,8 +3,6 @@ Option Strict Off
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Windows フォーム デザイナーで必要です。
-
     Private Sub TextBox20_TextLeave(sender As Object, e As EventArgs) Handles TextBox20.Leave
         ' Percent is taken from the rounded radians, so 10 degrees gives 0.1745 rad and 17.63
         ' percent. Setting TextBox21 fires its TextChanged, which recomputes all factors.
