@@ -6,14 +6,14 @@ Partial Public Class Form1
     Private Sub TextBox20_TextLeave(sender As Object, e As EventArgs) Handles TextBox20.Leave
         ' Percent is taken from the rounded radians, so 10 degrees gives 0.1745 rad and 17.63
         ' percent. Setting TextBox21 fires its TextChanged, which recomputes all factors.
-        TextBox21.Text = Val(Math.Round(Val(TextBox20.Text) * 3.141592653589793 / 180, 4))
+        TextBox21.Text = Val(Math.Round(Val(TextBox20.Text) * Math.PI / 180, 4))
         TextBox3.Text = Val(Math.Round(Math.Tan(CDbl(TextBox21.Text)) * 100, 2))
         ' Setting TextBox5 fires its TextChanged, which redoes the cover lookup for the new slope.
         TextBox5.Text = Val(TextBox3.Text)
     End Sub
 
     Private Sub TextBox21_TextLeave(sender As Object, e As EventArgs) Handles TextBox21.Leave
-        TextBox20.Text = Val(Math.Round(Val(TextBox21.Text) / 3.141592653589793 * 180, 2))
+        TextBox20.Text = Val(Math.Round(Val(TextBox21.Text) / Math.PI * 180, 2))
         TextBox3.Text = Val(Math.Round(Math.Tan(Val(TextBox21.Text)) * 100, 2))
         TextBox5.Text = Val(TextBox3.Text)
     End Sub
@@ -22,13 +22,13 @@ Partial Public Class Form1
         TextBox5.Text = Val(TextBox3.Text)
         ' Degrees are derived from the rounded radians rather than straight from the percent.
         TextBox21.Text = Val(Math.Round(Math.Atan(Val(TextBox3.Text) / 100), 4))
-        TextBox20.Text = Val(Math.Round(CDbl(TextBox21.Text) / 3.141592653589793 * 180, 2))
+        TextBox20.Text = Val(Math.Round(CDbl(TextBox21.Text) / Math.PI * 180, 2))
 
     End Sub
     Private Sub TextBox5_TextLeave(sender As Object, e As EventArgs) Handles TextBox5.Leave
         TextBox3.Text = TextBox5.Text
         TextBox21.Text = Val(Math.Round(Math.Atan(Val(TextBox3.Text) / 100), 4))
-        TextBox20.Text = Val(Math.Round(CDbl(TextBox21.Text) / 3.141592653589793 * 180, 2))
+        TextBox20.Text = Val(Math.Round(CDbl(TextBox21.Text) / Math.PI * 180, 2))
 
     End Sub
 
