@@ -6,29 +6,29 @@ Partial Public Class Form1
     Private Sub TextBox20_TextLeave(sender As Object, e As EventArgs) Handles TextBox20.Leave
         ' Percent is taken from the rounded radians, so 10 degrees gives 0.1745 rad and 17.63
         ' percent. Setting TextBox21 fires its TextChanged, which recomputes all factors.
-        TextBox21.Text = Val(Math.Round(Val(TextBox20.Text) * Math.PI / 180, 4))
-        TextBox3.Text = Val(Math.Round(Math.Tan(CDbl(TextBox21.Text)) * 100, 2))
+        TextBox21.Text = Math.Round(Val(TextBox20.Text) * Math.PI / 180, 4)
+        TextBox3.Text = Math.Round(Math.Tan(CDbl(TextBox21.Text)) * 100, 2)
         ' Setting TextBox5 fires its TextChanged, which redoes the cover lookup for the new slope.
         TextBox5.Text = Val(TextBox3.Text)
     End Sub
 
     Private Sub TextBox21_TextLeave(sender As Object, e As EventArgs) Handles TextBox21.Leave
-        TextBox20.Text = Val(Math.Round(Val(TextBox21.Text) / Math.PI * 180, 2))
-        TextBox3.Text = Val(Math.Round(Math.Tan(Val(TextBox21.Text)) * 100, 2))
+        TextBox20.Text = Math.Round(Val(TextBox21.Text) / Math.PI * 180, 2)
+        TextBox3.Text = Math.Round(Math.Tan(Val(TextBox21.Text)) * 100, 2)
         TextBox5.Text = Val(TextBox3.Text)
     End Sub
 
     Private Sub TextBox3_TextChanged(sender As Object, e As EventArgs) Handles TextBox3.Leave
         TextBox5.Text = Val(TextBox3.Text)
         ' Degrees are derived from the rounded radians rather than straight from the percent.
-        TextBox21.Text = Val(Math.Round(Math.Atan(Val(TextBox3.Text) / 100), 4))
-        TextBox20.Text = Val(Math.Round(CDbl(TextBox21.Text) / Math.PI * 180, 2))
+        TextBox21.Text = Math.Round(Math.Atan(Val(TextBox3.Text) / 100), 4)
+        TextBox20.Text = Math.Round(CDbl(TextBox21.Text) / Math.PI * 180, 2)
 
     End Sub
     Private Sub TextBox5_TextLeave(sender As Object, e As EventArgs) Handles TextBox5.Leave
         TextBox3.Text = TextBox5.Text
-        TextBox21.Text = Val(Math.Round(Math.Atan(Val(TextBox3.Text) / 100), 4))
-        TextBox20.Text = Val(Math.Round(CDbl(TextBox21.Text) / Math.PI * 180, 2))
+        TextBox21.Text = Math.Round(Math.Atan(Val(TextBox3.Text) / 100), 4)
+        TextBox20.Text = Math.Round(CDbl(TextBox21.Text) / Math.PI * 180, 2)
 
     End Sub
 
@@ -37,18 +37,18 @@ Partial Public Class Form1
         Dim m_2, m_3 As Double
         ' The exponent steps by slope in radians: above 0.05 gives 0.5, falling to 0.2 at 0.01 or
         ' less.
-        If 0.05 < CDbl(Val(TextBox21.Text)) Then
+        If 0.05 < Val(TextBox21.Text) Then
             m_1 = 0.5
-        ElseIf 0.03 < CDbl(Val(TextBox21.Text)) Then
+        ElseIf 0.03 < Val(TextBox21.Text) Then
             m_1 = 0.4
-        ElseIf 0.01 < CDbl(Val(TextBox21.Text)) Then
+        ElseIf 0.01 < Val(TextBox21.Text) Then
             m_1 = 0.3
         Else
             m_1 = 0.2
         End If
         ' With a length of 22.13 and a slope of 0.1745 rad, the length term is 1 and the result is
         ' about 2.819.
-        TextBox22.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22.13) ^ m_1 * (65.4 * Math.Sin(Val(TextBox21.Text)) * Math.Sin(Val(TextBox21.Text)) + 4.5 * Math.Sin(Val(TextBox21.Text)) + 0.0654), 4)
+        TextBox22.Text = Math.Round((Val(TextBox4.Text) / 22.13) ^ m_1 * (65.4 * Math.Sin(Val(TextBox21.Text)) * Math.Sin(Val(TextBox21.Text)) + 4.5 * Math.Sin(Val(TextBox21.Text)) + 0.0654), 4)
 
         If Val(TextBox4.Text) < 4.5 Then
             ' Below 4.5 the exponent m_3 becomes 0, so the length term equals 1 and the
@@ -62,18 +62,18 @@ Partial Public Class Form1
         m_3 = m_2 / (1 + m_2)
 
         If Val(TextBox4.Text) < 4.5 Then
-            TextBox23.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22.13) ^ m_3 * (3 * Math.Sin(Val(TextBox21.Text)) ^ 0.8 + 0.56), 4)
+            TextBox23.Text = Math.Round((Val(TextBox4.Text) / 22.13) ^ m_3 * (3 * Math.Sin(Val(TextBox21.Text)) ^ 0.8 + 0.56), 4)
         ElseIf Val(TextBox21.Text) < 0.09 Then
-            TextBox23.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22.13) ^ m_3 * (10.8 * Math.Sin(Val(TextBox21.Text)) + 0.03), 4)
+            TextBox23.Text = Math.Round((Val(TextBox4.Text) / 22.13) ^ m_3 * (10.8 * Math.Sin(Val(TextBox21.Text)) + 0.03), 4)
         Else
-            TextBox23.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22.13) ^ m_3 * (16.8 * Math.Sin(Val(TextBox21.Text)) - 0.5), 4)
+            TextBox23.Text = Math.Round((Val(TextBox4.Text) / 22.13) ^ m_3 * (16.8 * Math.Sin(Val(TextBox21.Text)) - 0.5), 4)
         End If
         Dim m_4 As Double
         m_4 = 0.4
-        TextBox24.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22.13) ^ m_3 * (Math.Sin(Val(TextBox21.Text)) / 0.0896) ^ m_4, 4)
+        TextBox24.Text = Math.Round((Val(TextBox4.Text) / 22.13) ^ m_3 * (Math.Sin(Val(TextBox21.Text)) / 0.0896) ^ m_4, 4)
         ' This is (m_3 + 1) times the TextBox24 value before its rounding; with m_3 = 0.5 it is
         ' 1.5 times larger.
-        TextBox25.Text = Math.Round((m_3 + 1) * (CDbl(Val(TextBox4.Text)) / 22.13) ^ m_3 * (Math.Sin(Val(TextBox21.Text)) / 0.0896) ^ m_4, 4)
+        TextBox25.Text = Math.Round((m_3 + 1) * (Val(TextBox4.Text) / 22.13) ^ m_3 * (Math.Sin(Val(TextBox21.Text)) / 0.0896) ^ m_4, 4)
 
         Dim m_5 As Double = 0.0
         ' Unlike m_1, this exponent is chosen from the degree value in TextBox20; the sine below
@@ -87,7 +87,7 @@ Partial Public Class Form1
         Else
             m_5 = 0.5
         End If
-        TextBox13.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22) ^ m_5 * (65.41 * Math.Sin(Val(TextBox21.Text)) * Math.Sin(Val(TextBox21.Text)) + 4.56 * Math.Sin(Val(TextBox21.Text)) + 0.065), 4)
+        TextBox13.Text = Math.Round((Val(TextBox4.Text) / 22) ^ m_5 * (65.41 * Math.Sin(Val(TextBox21.Text)) * Math.Sin(Val(TextBox21.Text)) + 4.56 * Math.Sin(Val(TextBox21.Text)) + 0.065), 4)
 
         ' Copies the result of whichever equation is selected into TextBox28. If none of these
         ' buttons is checked, TextBox28 keeps its old value.
@@ -113,16 +113,16 @@ Partial Public Class Form1
     Private Sub TextBox4_TextChanged(sender As Object, e As EventArgs) Handles TextBox4.TextChanged
         Dim m_1 As Double = 0.0
         Dim m_2, m_3 As Double
-        If 0.05 < CDbl(Val(TextBox21.Text)) Then
+        If 0.05 < Val(TextBox21.Text) Then
             m_1 = 0.5
-        ElseIf 0.03 < CDbl(Val(TextBox21.Text)) Then
+        ElseIf 0.03 < Val(TextBox21.Text) Then
             m_1 = 0.4
-        ElseIf 0.01 < CDbl(Val(TextBox21.Text)) Then
+        ElseIf 0.01 < Val(TextBox21.Text) Then
             m_1 = 0.3
         Else
             m_1 = 0.2
         End If
-        TextBox22.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22.13) ^ m_1 * (65.4 * Math.Sin(Val(TextBox21.Text)) * Math.Sin(Val(TextBox21.Text)) + 4.5 * Math.Sin(Val(TextBox21.Text)) + 0.0654), 4)
+        TextBox22.Text = Math.Round((Val(TextBox4.Text) / 22.13) ^ m_1 * (65.4 * Math.Sin(Val(TextBox21.Text)) * Math.Sin(Val(TextBox21.Text)) + 4.5 * Math.Sin(Val(TextBox21.Text)) + 0.0654), 4)
 
         If Val(TextBox4.Text) < 4.5 Then
             m_2 = 0.0
@@ -133,16 +133,16 @@ Partial Public Class Form1
         m_3 = m_2 / (1 + m_2)
 
         If Val(TextBox4.Text) < 4.5 Then
-            TextBox23.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22.13) ^ m_3 * (3 * Math.Sin(Val(TextBox21.Text)) ^ 0.8 + 0.56), 4)
+            TextBox23.Text = Math.Round((Val(TextBox4.Text) / 22.13) ^ m_3 * (3 * Math.Sin(Val(TextBox21.Text)) ^ 0.8 + 0.56), 4)
         ElseIf Val(TextBox21.Text) < 0.09 Then
-            TextBox23.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22.13) ^ m_3 * (10.8 * Math.Sin(Val(TextBox21.Text)) + 0.03), 4)
+            TextBox23.Text = Math.Round((Val(TextBox4.Text) / 22.13) ^ m_3 * (10.8 * Math.Sin(Val(TextBox21.Text)) + 0.03), 4)
         Else
-            TextBox23.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22.13) ^ m_3 * (16.8 * Math.Sin(Val(TextBox21.Text)) - 0.5), 4)
+            TextBox23.Text = Math.Round((Val(TextBox4.Text) / 22.13) ^ m_3 * (16.8 * Math.Sin(Val(TextBox21.Text)) - 0.5), 4)
         End If
         Dim m_4 As Double
         m_4 = 0.4
-        TextBox24.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22.13) ^ m_3 * (Math.Sin(Val(TextBox21.Text)) / 0.0896) ^ m_4, 4)
-        TextBox25.Text = Math.Round((m_3 + 1) * (CDbl(Val(TextBox4.Text)) / 22.13) ^ m_3 * (Math.Sin(Val(TextBox21.Text)) / 0.0896) ^ m_4, 4)
+        TextBox24.Text = Math.Round((Val(TextBox4.Text) / 22.13) ^ m_3 * (Math.Sin(Val(TextBox21.Text)) / 0.0896) ^ m_4, 4)
+        TextBox25.Text = Math.Round((m_3 + 1) * (Val(TextBox4.Text) / 22.13) ^ m_3 * (Math.Sin(Val(TextBox21.Text)) / 0.0896) ^ m_4, 4)
 
         Dim m_5 As Double = 0.0
         If Val(TextBox20.Text) < 0.57 Then
@@ -154,7 +154,7 @@ Partial Public Class Form1
         Else
             m_5 = 0.5
         End If
-        TextBox13.Text = Math.Round((CDbl(Val(TextBox4.Text)) / 22) ^ m_5 * (65.41 * Math.Sin(Val(TextBox21.Text)) * Math.Sin(Val(TextBox21.Text)) + 4.56 * Math.Sin(Val(TextBox21.Text)) + 0.065), 4)
+        TextBox13.Text = Math.Round((Val(TextBox4.Text) / 22) ^ m_5 * (65.41 * Math.Sin(Val(TextBox21.Text)) * Math.Sin(Val(TextBox21.Text)) + 4.56 * Math.Sin(Val(TextBox21.Text)) + 0.065), 4)
 
         If RadioButton6.Checked Then
             TextBox28.Text = TextBox22.Text
