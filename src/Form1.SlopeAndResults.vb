@@ -18,7 +18,7 @@ Partial Public Class Form1
         TextBox5.Text = Val(TextBox3.Text)
     End Sub
 
-    Private Sub TextBox3_TextChanged(sender As Object, e As EventArgs) Handles TextBox3.Leave
+    Private Sub TextBox3_TextLeave(sender As Object, e As EventArgs) Handles TextBox3.Leave
         TextBox5.Text = Val(TextBox3.Text)
         ' Degrees are derived from the rounded radians rather than straight from the percent.
         TextBox21.Text = Math.Round(Math.Atan(Val(TextBox3.Text) / 100), 4)
@@ -506,7 +506,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TextBox3_TextChanged_1(sender As Object, e As EventArgs) Handles TextBox3.TextChanged
+    Private Sub TextBox3_TextChanged(sender As Object, e As EventArgs) Handles TextBox3.TextChanged
 
 
     End Sub
