@@ -453,7 +453,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        Dim Data_Row As Integer
+        Dim HRU_Number As Integer
         Dim i, j, k As Integer
 
         ' Only a single selected unit is removed; none or several do nothing.
@@ -463,7 +463,7 @@ Partial Public Class Form1
 
         ' The HRU number is read from the item text; ListView3 rows carry the same number in their
         ' first column.
-        Data_Row = ListView4.Items(ListView4.SelectedItems(0).Index).Text
+        HRU_Number = ListView4.Items(ListView4.SelectedItems(0).Index).Text
 
         ListView4.SelectedItems(0).Remove()
 
@@ -476,7 +476,7 @@ Partial Public Class Form1
         'remove HRU
         For i = 0 To ListView3.Items.Count - 1
             j = k - i
-            If ListView3.Items(j).Text = Data_Row Then
+            If ListView3.Items(j).Text = HRU_Number Then
                 ListView3.Items(j).Remove()
             End If
         Next
@@ -485,9 +485,9 @@ Partial Public Class Form1
         k = ListView3.Items.Count - 1
         For i = 0 To ListView3.Items.Count - 1
             j = k - i
-            ' Rows equal to Data_Row are already gone, so this lowers every higher number by one.
+            ' Rows equal to HRU_Number are already gone, so this lowers every higher number by one.
             ' Removing unit 2 of 4 turns 3 and 4 into 2 and 3.
-            If ListView3.Items(j).Text > Data_Row - 1 Then
+            If ListView3.Items(j).Text > HRU_Number - 1 Then
                 ListView3.Items(j).Text = ListView3.Items(j).Text - 1
             End If
         Next
