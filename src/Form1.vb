@@ -26,7 +26,6 @@ Partial Public Class Form1
         End If
 
         'UNTUK TAHUNAN B
-        'UNTUK TAHUNAN B
         If RadioButton4.Checked Then
             If ComboBox3.SelectedIndex = 0 Then
                 MsgBox("Select Soil")
